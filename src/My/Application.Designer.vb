@@ -1,0 +1,15 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace My
+    
+    'The startup form that My.Application opens and runs.
+    Partial Friend Class MyApplication
+        
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.WindowsApplication1.Form1
+        End Sub
+    End Class
+End Namespace
