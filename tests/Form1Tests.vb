@@ -1,4 +1,3 @@
-Imports WindowsApplication1
 Imports Xunit
 
 Public Class Form1Tests
