@@ -38,7 +38,7 @@ Public Class Form1
         outputPassword()
     End Sub
 
-    Private Sub TextBox4_Click(sender As Object, e As EventArgs) Handles TextBox3.Click
+    Private Sub TextBox4_Click(sender As Object, e As EventArgs) Handles TextBox4.Click
         outputPassword()
     End Sub
 
