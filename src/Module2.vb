@@ -120,7 +120,7 @@ Module Module2
         t1 = BigInteger.Remainder(t1, 62)
         ' The two empty strings add no bytes, so the digest is that of the sentence alone.
         Dim s1 As String = WindowsApplication1.getPassWordFrom3Strings("The quick brown fox jumps over the lazy cog", "", "")
-        If s1.IndexOf((WindowsApplication1.getSymbolByIndex(t1))) = 0 Then
+        If s1.IndexOf(WindowsApplication1.getSymbolByIndex(t1)) = 0 Then
             Return 0
         Else
             Return 61
